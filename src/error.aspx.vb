@@ -1,0 +1,15 @@
+Public Class _error
+    Inherits System.Web.UI.Page
+
+    Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Dim info As String
+
+        info = Application("DeveloperInfo")
+        lblInfo.Text = info
+    End Sub
+
+    Protected Sub btnTryAgain_Click(sender As Object, e As EventArgs) Handles btnTryAgain.Click
+        Response.Redirect("default.aspx")
+    End Sub
+
+End Class
