@@ -1,0 +1,1 @@
+<%@ Application Language="C#" Inherits="FenroRio.Global_asax" %>
