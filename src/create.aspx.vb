@@ -5,7 +5,6 @@ Public Class create
     Inherits System.Web.UI.Page
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        UnobtrusiveValidationMode = UnobtrusiveValidationMode.None
         'set focus to textbox Lname
         txtLname.Focus()
 
