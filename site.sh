@@ -4,7 +4,7 @@
 #   bash site.sh test   serves in the background, runs the tests in tests/, then stops both servers
 set -eu
 cd "$(dirname "$0")"
-export MSBUILDDISABLENODEREUSE=1 DOTNET_CLI_USE_MSBUILD_SERVER=0 UseSharedCompilation=false MONO_IOMAP=all
+export MSBUILDDISABLENODEREUSE=1 DOTNET_CLI_USE_MSBUILD_SERVER=0 UseSharedCompilation=false
 dotnet build src/FenroRio.vbproj -nologo -v q
 run=$(mktemp -d)
 fastcgi-mono-server4 /applications=/:"$PWD/src" /socket=tcp:127.0.0.1:9000 & fcgi=$!
