@@ -33,7 +33,8 @@ Public Class LoginTests
     <Fact>
     Public Sub LogInLeadsHomeOnlyWithTheRightPassword()
         Dim browser As Browser = WithAccount()
-        browser.Open("default.aspx")
+        browser.Open("userHome.aspx")
+        Assert.Equal("default.aspx", browser.Page)
         browser.Click("btnLogin", "txtUser", "jordan", "txtPW", "secret1")
         Assert.Equal("userHome.aspx", browser.Page)
 
@@ -58,6 +59,8 @@ Public Class LoginTests
         browser.Click("btnLogin", "txtUser", "jordan", "txtPW", "secret1")
         Assert.Equal("Lab 5 - Jordan Avery", browser.Label("lblInfo"))
         browser.Click("btnLogOut")
+        Assert.Equal("default.aspx", browser.Page)
+        browser.Open("userHome.aspx")
         Assert.Equal("default.aspx", browser.Page)
     End Sub
 End Class
