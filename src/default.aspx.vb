@@ -34,7 +34,7 @@ Public Class _default
 
 
     Protected Sub btnLogin_Click(sender As Object, e As EventArgs) Handles btnLogin.Click
-        If txtUser.Text = Request.Cookies("UserID").Value And txtPW.Text = Request.Cookies("Password").Value Then
+        If Request.Cookies("UserID") IsNot Nothing AndAlso txtUser.Text = Request.Cookies("UserID").Value AndAlso txtPW.Text = Request.Cookies("Password").Value Then
             Session("UserID") = txtUser.Text
             Response.Redirect("userHome.aspx")
         Else

@@ -41,6 +41,13 @@ Public Class LoginTests
         browser.Open("default.aspx")
         browser.Click("btnLogin", "txtUser", "jordan", "txtPW", "secret2")
         Assert.Equal("error.aspx", browser.Page)
+
+        'the account's cookies expire while the login page is open
+        browser.Open("default.aspx")
+        browser.Cookie("UserID").Expired = True
+        browser.Cookie("Password").Expired = True
+        browser.Click("btnLogin", "txtUser", "jordan", "txtPW", "secret1")
+        Assert.Equal("error.aspx", browser.Page)
     End Sub
 
     <Fact>
