@@ -67,6 +67,8 @@ Public Class create
             'PW hint is stored in a session variable in case of user forgetting their password
             If txtPWHint.Text <> "" Then
                 Session("Hint") = txtPWHint.Text
+            Else
+                Session.Remove("Hint")
             End If
 
 

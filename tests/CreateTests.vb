@@ -1,7 +1,7 @@
 Public Class CreateTests
-    ''' <summary>Fills create.aspx with a valid account but for the values given, and clicks Create account.</summary>
-    Private Shared Function Create(firstName As String, userId As String, verify As String, hint As String) As Browser
-        Dim browser As New Browser()
+    ''' <summary>Fills create.aspx with a valid account but for the values given, and clicks Create account, in a new browser or the one given.</summary>
+    Private Shared Function Create(firstName As String, userId As String, verify As String, hint As String, Optional browser As Browser = Nothing) As Browser
+        If browser Is Nothing Then browser = New Browser()
         browser.Open("create.aspx")
         browser.Click("btnCreate", "txtLname", "Avery", "txtFname", firstName, "txtDOB", "04/12/1990",
                       "txtUID", userId, "txtPW", "secret1", "txtVerify", verify, "txtPWHint", hint)
@@ -44,7 +44,8 @@ Public Class CreateTests
         browser.Click("chkHint", "chkHint", "on")
         Assert.Equal("my cat", browser.Label("lblHint"))
 
-        browser = Create("Tom", "avery", "secret1", "")
+        'a second account in the same session, with no hint, has none
+        browser = Create("Tom", "avery", "secret1", "", browser)
         browser.Click("LinkButton1")
         Assert.Contains("disabled", browser.Tag("chkHint"))
         Assert.Equal("No hint was created.", browser.Label("lblHint"))
