@@ -10,9 +10,7 @@ Public Class create
 
         'Developer info is stored in application variable
         'Access developer info via the global.asax file
-        Dim info As String
-        info = Application("DeveloperInfo")
-        lblInfo.Text = info
+        lblInfo.Text = Application("DeveloperInfo")
 
     End Sub
 

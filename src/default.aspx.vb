@@ -4,10 +4,7 @@ Public Class _default
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         txtUser.Focus()
 
-        Dim info As String
-
-        info = Application("DeveloperInfo")
-        lblInfo.Text = info
+        lblInfo.Text = Application("DeveloperInfo")
 
         If Session("Hint") Is Nothing Then
             chkHint.Enabled = False

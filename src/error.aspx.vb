@@ -2,10 +2,7 @@ Public Class _error
     Inherits System.Web.UI.Page
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim info As String
-
-        info = Application("DeveloperInfo")
-        lblInfo.Text = info
+        lblInfo.Text = Application("DeveloperInfo")
     End Sub
 
     Protected Sub btnTryAgain_Click(sender As Object, e As EventArgs) Handles btnTryAgain.Click

@@ -9,10 +9,7 @@ Public Class success
             End If
         End If
 
-        Dim info As String
-
-        info = Application("DeveloperInfo")
-        lblInfo.Text = info
+        lblInfo.Text = Application("DeveloperInfo")
     End Sub
 
     Protected Sub LinkButton1_Click(sender As Object, e As EventArgs) Handles LinkButton1.Click

@@ -7,10 +7,7 @@ Public Class userHome
             Response.Redirect("default.aspx")
         End If
 
-        Dim info As String
-
-        info = Application("DeveloperInfo")
-        lblInfo.Text = info
+        lblInfo.Text = Application("DeveloperInfo")
     End Sub
 
     Protected Sub btnLogOut_Click(sender As Object, e As EventArgs) Handles btnLogOut.Click
