@@ -10,7 +10,7 @@
         <p><asp:Label ID="lblInfo" runat="server" /></p>
         <h1>Account created</h1>
         <p><asp:Label ID="lblSuccess" runat="server" /></p>
-        <p><asp:LinkButton ID="LinkButton1" runat="server" Text="Back to log in" /></p>
+        <p><asp:LinkButton ID="lnkLogin" runat="server" Text="Back to log in" /></p>
     </form>
 </body>
 </html>

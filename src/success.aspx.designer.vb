@@ -32,11 +32,11 @@ Partial Public Class success
     Protected WithEvents lblSuccess As Global.System.Web.UI.WebControls.Label
 
     '''<summary>
-    '''LinkButton1 control.
+    '''lnkLogin control.
     '''</summary>
     '''<remarks>
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents LinkButton1 As Global.System.Web.UI.WebControls.LinkButton
+    Protected WithEvents lnkLogin As Global.System.Web.UI.WebControls.LinkButton
 End Class

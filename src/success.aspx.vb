@@ -12,7 +12,7 @@ Public Class success
         lblInfo.Text = Application("DeveloperInfo")
     End Sub
 
-    Protected Sub LinkButton1_Click(sender As Object, e As EventArgs) Handles LinkButton1.Click
+    Protected Sub lnkLogin_Click(sender As Object, e As EventArgs) Handles lnkLogin.Click
         Response.Redirect("default.aspx")
     End Sub
 End Class

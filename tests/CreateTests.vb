@@ -17,7 +17,7 @@ Public Class CreateTests
         Assert.Equal("Tom & Jerry", browser.Cookie("FirstName").Value)
         Assert.True(browser.Cookie("Password").HttpOnly)
 
-        browser.Click("LinkButton1")
+        browser.Click("lnkLogin")
         Assert.Equal("default.aspx", browser.Page)
         Assert.Contains("value=""avery""", browser.Tag("txtUser"))
         browser.Click("btnLogin", "txtUser", "avery", "txtPW", "secret1")
@@ -38,7 +38,7 @@ Public Class CreateTests
     <Fact>
     Public Sub TickingTheHintBoxShowsTheHint()
         Dim browser As Browser = Create("Tom", "avery", "secret1", "my cat")
-        browser.Click("LinkButton1")
+        browser.Click("lnkLogin")
         Assert.Equal("", browser.Label("lblHint"))
         Assert.Contains("__doPostBack", browser.Tag("chkHint"))
         browser.Click("chkHint", "chkHint", "on")
@@ -46,7 +46,7 @@ Public Class CreateTests
 
         'a second account in the same session, with no hint, has none
         browser = Create("Tom", "avery", "secret1", "", browser)
-        browser.Click("LinkButton1")
+        browser.Click("lnkLogin")
         Assert.Contains("disabled", browser.Tag("chkHint"))
         Assert.Equal("No hint was created.", browser.Label("lblHint"))
     End Sub
